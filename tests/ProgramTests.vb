@@ -21,14 +21,14 @@ Public Class ProgramTests
 
     <Fact>
     Public Sub PortListIsFilledOnLoadAndRefreshedWithoutDuplicates()
-        Dim expected = New Microsoft.VisualBasic.Devices.Ports().SerialPortNames.ToArray()
-        Assert.Contains(ProgramFixture.PortName, expected)
         ' Sorted, since the order of the names may change from one listing to the next.
+        Dim expected = New Microsoft.VisualBasic.Devices.Ports().SerialPortNames.OrderBy(Function(name) name).ToArray()
+        Assert.Contains(ProgramFixture.PortName, expected)
         Dim listed = Function() program.Ui(Function() Form.portSelect.Items.Cast(Of String)().OrderBy(Function(name) name).ToArray())
-        Assert.Equal(expected.OrderBy(Function(name) name), listed())
+        Assert.Equal(expected, listed())
         program.Ui(Sub() Form.portSelect.SelectedIndex = -1)
         program.Ui(Sub() Form.btnRefresh.PerformClick())
-        Assert.Equal(expected.OrderBy(Function(name) name), listed())
+        Assert.Equal(expected, listed())
         Assert.Equal(program.Ui(Function() Form.portSelect.Items(0)), program.Ui(Function() Form.portSelect.Text))
     End Sub
 
