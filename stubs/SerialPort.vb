@@ -1,7 +1,8 @@
 ' Stand-in for System.IO.Ports.SerialPort, compiled into the program only off Windows (Mono).
 ' Mono's own SerialPort refuses a pseudo-terminal on Open and never raises DataReceived; this one
 ' opens the port's device file, reads it on a background thread and raises DataReceived there for
-' each chunk of bytes that arrives. It holds only the members that Form1 calls.
+' each chunk of bytes that arrives; Close ends the reading at once. It holds only the members that
+' Form1 calls.
 Namespace Global.System.IO.Ports
     Public Class SerialDataReceivedEventArgs
         Inherits EventArgs
@@ -49,7 +50,7 @@ Namespace Global.System.IO.Ports
         Public Function ReadLine() As String
             Dim text = pending.ToString()
             Do While text.IndexOf(vbLf) < 0
-                If ReadChunk() = 0 Then Throw New IO.EndOfStreamException()
+                If ReadChunk() < 0 Then Throw New IO.EndOfStreamException()
                 text = pending.ToString()
             Loop
             Dim length = text.IndexOf(vbLf)
@@ -57,26 +58,50 @@ Namespace Global.System.IO.Ports
             Return text.Substring(0, length)
         End Function
 
+        ' Waits for a read in progress, so that no byte that comes after the close is taken.
         Public Sub Close()
-            If stream IsNot Nothing Then stream.Dispose()
-            stream = Nothing
+            SyncLock pending
+                If stream IsNot Nothing Then stream.Dispose()
+                stream = Nothing
+            End SyncLock
         End Sub
 
         Private Sub ReadLoop()
             Try
-                Do While IsOpen AndAlso ReadChunk() > 0
-                    RaiseEvent DataReceived(Me, New SerialDataReceivedEventArgs())
-                Loop
+                Dim count As Integer
+                Do
+                    count = ReadChunk()
+                    If count > 0 Then RaiseEvent DataReceived(Me, New SerialDataReceivedEventArgs())
+                Loop While count >= 0
             Catch ex As IO.IOException
                 ' The device went away, as when the board is unplugged: reading ends.
             End Try
         End Sub
 
+        ' Waits up to 100 ms for bytes: gives how many came, 0 for none yet, -1 once the port is closed
+        ' or the device is gone.
         Private Function ReadChunk() As Integer
-            Dim buffer(4095) As Byte
-            Dim count = stream.Read(buffer, 0, buffer.Length)
-            pending.Append(Text.Encoding.ASCII.GetString(buffer, 0, count))
-            Return count
+            Dim current = stream
+            If current Is Nothing Then Return -1
+            Dim ready As New PollFd With {.fd = current.SafeFileHandle.DangerousGetHandle().ToInt32(), .events = 1}
+            If poll(ready, 1, 100) <= 0 Then Return 0
+            SyncLock pending
+                If stream Is Nothing Then Return -1
+                Dim buffer(4095) As Byte
+                Dim count = stream.Read(buffer, 0, buffer.Length)
+                pending.Append(Text.Encoding.ASCII.GetString(buffer, 0, count))
+                Return If(count = 0, -1, count)
+            End SyncLock
+        End Function
+
+        Private Structure PollFd
+            Public fd As Integer
+            Public events As Short
+            Public revents As Short
+        End Structure
+
+        <Runtime.InteropServices.DllImport("libc")>
+        Private Shared Function poll(ByRef fds As PollFd, count As UInteger, timeout As Integer) As Integer
         End Function
     End Class
 End Namespace
