@@ -82,18 +82,16 @@ Public Class Form1
             incoming = sp.ReadLine
         Catch ex As TimeoutException
         End Try
-        ' The close button only sets isPortClose; the port is closed here, on the reading thread,
-        ' when the next line arrives after the click.
+        ' The close button closes the port itself and leaves isPortClose False.
         If isPortClose = True Then
             sp.Close()
             isPortClose = False
         End If
         ' Input port status
         If incoming <> oldincoming Then
-            If (incoming.StartsWith("Pb")) Then
-                ' The line must be at least 16 characters long, or Substring throws. In
-                ' "Pb00000000000001", the 14 flags start at index 2, and flag i drives
-                ' stateBoxs(i).
+            If (incoming.StartsWith("Pb") AndAlso incoming.Length >= 16) Then
+                ' A shorter line, cut off on the way, is passed over. In "Pb00000000000001",
+                ' the 14 flags start at index 2, and flag i drives stateBoxs(i).
                 Dim scope_sinMsg = incoming.Substring(2, 14)
                 ' loop to set values for port information
                 For i As Integer = 0 To 13
@@ -107,7 +105,7 @@ Public Class Form1
                                   End If
                               End Sub)
                 Next
-            ElseIf (incoming.StartsWith("Db")) Then
+            ElseIf (incoming.StartsWith("Db") AndAlso incoming.Length >= 16) Then
                 ' This uses the same 16-character layout as "Pb". A "1" shows "O" and any other
                 ' character shows "I".
                 Dim scope_sinMsg = incoming.Substring(2, 14)
@@ -185,7 +183,7 @@ EH:
         btnClose.Enabled = False
 
         Try
-            isPortClose = True
+            Serial.Close()
         Catch ex As TimeoutException
             MsgBox("Problems closing port.", vbOKOnly, "Error")
         End Try

@@ -13,7 +13,6 @@ Public Class ProgramFixture
     Private ReadOnly boardName As String = IO.Path.Combine(IO.Path.GetTempPath(), "syvaVik-board")
     Private ReadOnly socat As Diagnostics.Process
     Private ReadOnly board As IO.FileStream
-    Private sent As Integer
     Public ReadOnly Form As syvaVik.Form1
 
     Public Sub New()
@@ -63,12 +62,10 @@ Public Class ProgramFixture
            End Sub)
     End Sub
 
-    ' CLOSE, then the line that lets the program close the port.
+    ' CLOSE closes the port at once, with no line from the board.
     Public Sub ClosePort()
         Ui(Sub() Form.btnClose.PerformClick())
-        sent += 1
-        Send("~closing " & sent)
-        WaitFor(Function() Not Serial().IsOpen)
+        Assert.False(Serial().IsOpen)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

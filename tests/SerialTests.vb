@@ -36,6 +36,9 @@ Public Class SerialTests
         Dim boxes As Control() = {Form.PortDLed13, Form.PortDLed12, Form.PortDLed11, Form.PortDLed10, Form.PortDLed9, Form.PortDLed8,
             Form.PortBLed7, Form.PortBLed6, Form.PortBLed5, Form.PortBLed4, Form.PortBLed3, Form.PortBLed2, Form.PortBLedRx, Form.PortBLedTx}
         program.OpenPort()
+        ' A line cut off on the way is passed over, and reading goes on.
+        program.Send("Pb1")
+        Threading.Thread.Sleep(300)
         For Each flags In Patterns()
             program.Send("Pb" & flags)
             ProgramFixture.WaitFor(Function() program.Ui(Function() String.Concat(boxes.Select(Function(b) If(b.Visible, "1", "0")))) = flags)
@@ -48,6 +51,8 @@ Public Class SerialTests
         Dim labels As Label() = {Form.PortDDir13Label, Form.PortDDir12Label, Form.PortDDir11Label, Form.PortDDir10Label, Form.PortDDir9Label, Form.PortDDir8Label,
             Form.PortBDir7Label, Form.PortBDir6Label, Form.PortBDir5Label, Form.PortBDir4Label, Form.PortBDir3Label, Form.PortBDir2Label, Form.PortBDir1Label, Form.PortBDir0Label}
         program.OpenPort()
+        program.Send("Db1")
+        Threading.Thread.Sleep(300)
         For Each flags In Patterns().Append("x1111111111111")
             program.Send("Db" & flags)
             Dim expected = flags.Replace("1", "O").Replace("0", "I").Replace("x", "I")
@@ -73,14 +78,10 @@ Public Class SerialTests
     End Sub
 
     <Fact>
-    Public Sub CloseGivesTheControlsBackAtOnceAndClosesThePortOnTheNextLine()
+    Public Sub CloseClosesThePortAndGivesTheControlsBackAtOnce()
         program.OpenPort()
-        program.Ui(Sub() Form.btnClose.PerformClick())
+        program.ClosePort()
         Assert.Equal({True, True, True, False}, program.Ui(Function() {Form.btnOpen.Visible, Form.portSelect.Enabled, Form.btnRefresh.Enabled, Form.btnClose.Visible}))
-        Assert.True(program.Serial().IsOpen)
-        program.Send("~last line")
-        ProgramFixture.WaitFor(Function() Not program.Serial().IsOpen)
-        Assert.EndsWith("last line", program.Ui(Function() Form.TextBox1.Text))
     End Sub
 
     <Fact>
