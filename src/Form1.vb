@@ -92,13 +92,13 @@ Public Class Form1
             If (incoming.StartsWith("Pb") AndAlso incoming.Length >= 16) Then
                 ' A shorter line, cut off on the way, is passed over. In "Pb00000000000001",
                 ' the 14 flags start at index 2, and flag i drives stateBoxs(i).
-                Dim scope_sinMsg = incoming.Substring(2, 14)
+                Dim flags = incoming.Substring(2, 14)
                 ' loop to set values for port information
                 For i As Integer = 0 To 13
                     ' Controls must be changed on the UI thread. Invoke blocks this thread until
                     ' each update is done.
                     Me.Invoke(Sub()
-                                  If (scope_sinMsg.Substring(i, 1) = "1") Then
+                                  If (flags.Substring(i, 1) = "1") Then
                                       Module1.stateBoxs(i).Visible = True
                                   Else
                                       Module1.stateBoxs(i).Visible = False
@@ -108,11 +108,11 @@ Public Class Form1
             ElseIf (incoming.StartsWith("Db") AndAlso incoming.Length >= 16) Then
                 ' This uses the same 16-character layout as "Pb". A "1" shows "O" and any other
                 ' character shows "I".
-                Dim scope_sinMsg = incoming.Substring(2, 14)
+                Dim flags = incoming.Substring(2, 14)
                 ' loop to set values for port information
                 For i As Integer = 0 To 13
                     Me.Invoke(Sub()
-                                  If (scope_sinMsg.Substring(i, 1) = "1") Then
+                                  If (flags.Substring(i, 1) = "1") Then
                                       Module1.dirLabels(i).Text = "O"
                                   Else
                                       Module1.dirLabels(i).Text = "I"
